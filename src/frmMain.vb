@@ -124,10 +124,10 @@ Public Class frmMain
     End Sub
 
     Private Sub cmdCount1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCount1.Click
-        MsgBox(CStr(Me.txt1.GetLineFromCharIndex(Me.txt1.Text.Length - 1) - 1.ToString) & " lines", MsgBoxStyle.Information, "Line Count")
+        MsgBox(CStr(Me.txt1.GetLineFromCharIndex(Me.txt1.Text.Length - 1) - Me.txt1.GetLineFromCharIndex(0) + 1) & " lines", MsgBoxStyle.Information, "Line Count")
     End Sub
     Private Sub cmdCount2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCount2.Click
-        MsgBox(CStr(Me.txt2.GetLineFromCharIndex(Me.txt2.Text.Length - 1) - 1.ToString) & " lines", MsgBoxStyle.Information, "Line Count")
+        MsgBox(CStr(Me.txt2.GetLineFromCharIndex(Me.txt2.Text.Length - 1) - Me.txt2.GetLineFromCharIndex(0) + 1) & " lines", MsgBoxStyle.Information, "Line Count")
     End Sub
 
 #End Region
@@ -218,11 +218,11 @@ Public Class frmMain
         lines = Me.txt1.Text.Split(SplitOn, StringSplitOptions.RemoveEmptyEntries) 'split the text into lines
         For Each line In lines
             If modMain.bFront Then 'add TEXT infront / beside of line
-                ' A single space joins the phrase and the keyword: "buy" before "shoes" gives "buy
-                ' shoes".
-                sb.Append(modMain.sText & " " & line & Environment.NewLine)
+                ' With the space option on, a space joins the phrase and the keyword: "buy" before
+                ' "shoes" gives "buy shoes"; with it off, "buyshoes".
+                sb.Append(modMain.sText & If(modMain.bSpace, " ", "") & line & Environment.NewLine)
             Else 'add text following line
-                sb.Append(line & " " & modMain.sText & Environment.NewLine)
+                sb.Append(line & If(modMain.bSpace, " ", "") & modMain.sText & Environment.NewLine)
             End If
             cnt += 1
 
