@@ -1,0 +1,45 @@
+Imports System.IO
+Imports Keyword_Expander
+Imports Xunit
+
+Public Class modWebServicesTests
+    Implements IDisposable
+
+    <Fact>
+    Public Sub ATamperedKeyFileLeavesTheProgramInTrialMode()
+        File.WriteAllText(modWebServices.KeyFilePath, """Someone"",1234567,1,2,3")
+        Dim main As New frmMain
+        main.Show()
+        Assert.False(modWebServices.Licensed)
+        Assert.Equal("Trial Mode", modWebServices.LicensedTo)
+    End Sub
+
+    <Fact>
+    Public Sub ValidateKeyRefusesAnEmptyNameKeyZeroAndAWrongKey()
+        Assert.False(modWebServices.ValidateKey("", 1234567))
+        Assert.False(modWebServices.ValidateKey("Someone", 0))
+        Assert.False(modWebServices.ValidateKey("Someone", 1234567))
+    End Sub
+
+    ''' <summary>Needs the web service stand-in that the README's test command starts.</summary>
+    <Fact>
+    Public Sub VersionCheckOffersANewerVersionOnlyWhenTheVersionsDiffer()
+        Dim data As String = Environment.GetEnvironmentVariable("STUB_VERSIONS")
+        Dim messages As New List(Of String)
+        Global.Keyword_Expander.My.MySettings.Default("Keyword_Expander_com_galriro_www_WebServices") = Environment.GetEnvironmentVariable("STUB_URL")
+        File.WriteAllText(data, "KWE1|9.9.9|http://www.vendor-site.example/|||")
+        Answering(AddressOf modWebServices.VersionCheck, Note(messages, "No"))
+        Assert.Equal({"There is a newer version available.  Would you like to download it?"}, messages)
+        File.WriteAllText(data, "KWE1|1.0.0|http://www.vendor-site.example/|||")
+        Answering(AddressOf modWebServices.VersionCheck)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Mono's My.Computer.FileSystem.DeleteFile fails, so KeyCheck may leave the tampered file.
+        File.Delete(modWebServices.KeyFilePath)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+End Class
