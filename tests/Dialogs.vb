@@ -30,6 +30,12 @@ Friend Module Dialogs
         Assert.Equal(answers.Length, n)
     End Sub
 
+    Friend Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
     Friend Sub Press(ByVal f As Form, ByVal button As String)
         f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
     End Sub
@@ -68,9 +74,7 @@ Public MustInherit Class MainWindow
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        CloseAll()
     End Sub
 
 End Class

@@ -37,9 +37,7 @@ Public Class modWebServicesTests
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Mono's My.Computer.FileSystem.DeleteFile fails, so KeyCheck may leave the tampered file.
         File.Delete(modWebServices.KeyFilePath)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        CloseAll()
     End Sub
 
 End Class
