@@ -42,7 +42,7 @@ Public Class frmExpand
         bSpace = Me.cbSpace.Checked
         bClearBeforeExpand = Me.cbClearBeforeExpand.Checked
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -50,7 +50,7 @@ Public Class frmExpand
 
         ' Cancel blanks only sText, so the other settings keep their earlier values.
         sText = ""
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

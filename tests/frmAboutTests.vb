@@ -14,6 +14,7 @@ Public Class frmAboutTests
                       about.cmdOK.PerformClick()
                   End Sub)
         Assert.Equal("Keyword Expander|version 1.0.0|Copyright Privitra Systems", shown)
+        Assert.True(Me.main.Enabled)
     End Sub
 
 End Class

@@ -22,6 +22,7 @@ Public Class frmExpandTests
         Assert.Equal("buyshoes" & NL, Me.main.txt2.Text)
         Answering(Sub() Me.main.cmdExpand.PerformClick(), Fill("buy", True, True))
         Assert.Equal("buy shoes" & NL, Me.main.txt2.Text)
+        Assert.True(Me.main.Enabled)
     End Sub
 
     <Fact>
@@ -38,6 +39,7 @@ Public Class frmExpandTests
         Me.main.txt2.Text = "old" & NL
         Answering(Sub() Me.main.cmdExpand.PerformClick(), Fill("buy", True, True, "Cancel"))
         Assert.Equal("old" & NL, Me.main.txt2.Text)
+        Assert.True(Me.main.Enabled)
     End Sub
 
     <Fact>
