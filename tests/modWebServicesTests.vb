@@ -5,13 +5,18 @@ Imports Xunit
 Public Class modWebServicesTests
     Implements IDisposable
 
-    <Fact>
-    Public Sub ATamperedKeyFileLeavesTheProgramInTrialMode()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ATamperedKeyFileLeavesTheProgramInTrialModeAndIsDeleted(ByVal isReadOnly As Boolean)
         File.WriteAllText(modWebServices.KeyFilePath, """Someone"",1234567,1,2,3")
+        If isReadOnly Then File.SetAttributes(modWebServices.KeyFilePath, FileAttributes.ReadOnly)
         Dim main As New frmMain
         main.Show()
+        Assert.True(main.Visible)
         Assert.False(modWebServices.Licensed)
         Assert.Equal("Trial Mode", modWebServices.LicensedTo)
+        Assert.False(File.Exists(modWebServices.KeyFilePath))
     End Sub
 
     <Fact>
@@ -35,7 +40,6 @@ Public Class modWebServicesTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Mono's My.Computer.FileSystem.DeleteFile fails, so KeyCheck may leave the tampered file.
         File.Delete(modWebServices.KeyFilePath)
         CloseAll()
     End Sub
