@@ -99,19 +99,19 @@ Public Class frmMain
     End Sub
 
     Private Sub cmdCut1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCut1.Click
-        My.Computer.Clipboard.SetText(Me.txt1.Text)
+        If Me.txt1.Text <> "" Then My.Computer.Clipboard.SetText(Me.txt1.Text)
         Me.txt1.Clear()
     End Sub
     Private Sub cmdCut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCut2.Click
-        My.Computer.Clipboard.SetText(Me.txt2.Text)
+        If Me.txt2.Text <> "" Then My.Computer.Clipboard.SetText(Me.txt2.Text)
         Me.txt2.Clear()
     End Sub
 
     Private Sub cmdCopy1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopy1.Click
-        My.Computer.Clipboard.SetText(Me.txt1.Text)
+        If Me.txt1.Text <> "" Then My.Computer.Clipboard.SetText(Me.txt1.Text)
     End Sub
     Private Sub cmdCopy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopy2.Click
-        My.Computer.Clipboard.SetText(Me.txt2.Text)
+        If Me.txt2.Text <> "" Then My.Computer.Clipboard.SetText(Me.txt2.Text)
     End Sub
 
     Private Sub cmdPaste1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPaste1.Click

@@ -53,6 +53,10 @@ Public Class frmMainTests
             Assert.Equal("boots" & NL & "shoes" & NL, list.txt.Text)
             list.clear.PerformClick()
             Assert.Equal("", list.txt.Text)
+            ' An empty list cuts and copies nothing, and the program goes on.
+            list.cut.PerformClick()
+            list.copy.PerformClick()
+            Assert.Equal("boots" & NL & "shoes" & NL, Clipboard.GetText())
         Next
     End Sub
 
