@@ -36,8 +36,10 @@ Public Class frmMain
             ' An encoding is taken from a byte order mark if there is one; otherwise the file is
             ' read as UTF-8.
             sr = New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile, True)
-            Me.txt1.Text = sr.ReadToEnd
-            sr.Close()
+            Using sr
+                Me.txt1.Text = sr.ReadToEnd
+                sr.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Opening File")
         End Try
@@ -57,8 +59,10 @@ Public Class frmMain
         Try
             ' The default StreamWriter writes UTF-8 without a byte order mark.
             sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
-            sw.Write(Me.txt1.Text)
-            sw.Close()
+            Using sw
+                sw.Write(Me.txt1.Text)
+                sw.Close()
+            End Using
             ok = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Saving File")
@@ -78,8 +82,10 @@ Public Class frmMain
 
         Try
             sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
-            sw.Write(Me.txt2.Text)
-            sw.Close()
+            Using sw
+                sw.Write(Me.txt2.Text)
+                sw.Close()
+            End Using
             ok = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Saving File")
