@@ -38,7 +38,6 @@ Public Class frmMain
             sr = New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile, True)
             Using sr
                 Me.txt1.Text = sr.ReadToEnd
-                sr.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Opening File")
@@ -61,7 +60,6 @@ Public Class frmMain
             sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
             Using sw
                 sw.Write(Me.txt1.Text)
-                sw.Close()
             End Using
             ok = True
         Catch ex As Exception
@@ -84,7 +82,6 @@ Public Class frmMain
             sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
             Using sw
                 sw.Write(Me.txt2.Text)
-                sw.Close()
             End Using
             ok = True
         Catch ex As Exception
