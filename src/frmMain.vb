@@ -48,12 +48,9 @@ Public Class frmMain
 
         Dim r As DialogResult
         Dim sw As System.IO.StreamWriter
-        Dim ok As Boolean
 
         r = Me.SaveFileDialog1.ShowDialog(Me)
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub
-
-        ok = False
 
         Try
             ' The default StreamWriter writes UTF-8 without a byte order mark.
@@ -61,7 +58,6 @@ Public Class frmMain
             Using sw
                 sw.Write(Me.txt1.Text)
             End Using
-            ok = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Saving File")
         End Try
@@ -71,19 +67,15 @@ Public Class frmMain
 
         Dim r As DialogResult
         Dim sw As System.IO.StreamWriter
-        Dim ok As Boolean
 
         r = Me.SaveFileDialog1.ShowDialog(Me)
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub
-
-        ok = False
 
         Try
             sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
             Using sw
                 sw.Write(Me.txt2.Text)
             End Using
-            ok = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Saving File")
         End Try
