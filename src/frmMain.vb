@@ -27,7 +27,6 @@ Public Class frmMain
     Private Sub cmdOpen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen1.Click
 
         Dim r As DialogResult
-        Dim sr As System.IO.StreamReader
 
         r = Me.OpenFileDialog1.ShowDialog(Me)
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub
@@ -35,8 +34,7 @@ Public Class frmMain
         Try
             ' An encoding is taken from a byte order mark if there is one; otherwise the file is
             ' read as UTF-8.
-            sr = New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile, True)
-            Using sr
+            Using sr As New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile, True)
                 Me.txt1.Text = sr.ReadToEnd
             End Using
         Catch ex As Exception
@@ -47,15 +45,13 @@ Public Class frmMain
     Private Sub cmdSave1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave1.Click
 
         Dim r As DialogResult
-        Dim sw As System.IO.StreamWriter
 
         r = Me.SaveFileDialog1.ShowDialog(Me)
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Try
             ' The default StreamWriter writes UTF-8 without a byte order mark.
-            sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
-            Using sw
+            Using sw As New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
                 sw.Write(Me.txt1.Text)
             End Using
         Catch ex As Exception
@@ -66,14 +62,12 @@ Public Class frmMain
     Private Sub cmdSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave2.Click
 
         Dim r As DialogResult
-        Dim sw As System.IO.StreamWriter
 
         r = Me.SaveFileDialog1.ShowDialog(Me)
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Try
-            sw = New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
-            Using sw
+            Using sw As New System.IO.StreamWriter(Me.SaveFileDialog1.OpenFile)
                 sw.Write(Me.txt2.Text)
             End Using
         Catch ex As Exception
